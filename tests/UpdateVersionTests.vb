@@ -7,20 +7,34 @@ Public Class UpdateVersionTests
     Private ReadOnly installer As String = Path.Combine(folder, "update_installer.exe")
     Private ReadOnly mark As String = Path.Combine(folder, "installed.log")
 
-    ' Trợ giúp → Phiên bản on a thread of its own, as the update ends that thread's program;
-    ' returns whether the update window is still open.
+    ' Trợ giúp → Phiên bản on a thread of its own that runs the main window as the start does, so that
+    ' the update's end quits that thread's loop alone; returns whether the update window is still open.
     Private Function Update(ByVal address As String) As Boolean
         Dim open As Boolean
         Dim ui As New Thread(Sub()
+                                 Dim main As QL_ban_hang = MyProject.Forms.QL_ban_hang
                                  MyProject.Forms.Form1.tx_loadsetup.Text = address
-                                 MyProject.Forms.QL_ban_hang.mm_infoversion.PerformClick()
-                                 open = MyProject.Forms.update_version.Visible
-                                 MyProject.Forms.update_version.Close()
+                                 AddHandler main.Shown, Sub()
+                                                            main.mm_infoversion.PerformClick()
+                                                            open = MyProject.Forms.update_version.Visible
+                                                            MyProject.Forms.update_version.Close()
+                                                            main.Close()
+                                                        End Sub
+                                 System.Windows.Forms.Application.Run(main)
                              End Sub)
         ui.Start()
         ui.Join()
         Return open
     End Function
+
+    ' Waits up to 10 s for the installer's runs to leave that many lines in installed.log.
+    Private Sub WaitForRuns(ByVal runs As Integer)
+        For i As Integer = 1 To 100
+            If File.Exists(mark) AndAlso File.ReadAllLines(mark).Length = runs Then Exit For
+            Thread.Sleep(100)
+        Next
+        Assert.Equal(runs, File.ReadAllLines(mark).Length)
+    End Sub
 
     Private Function Downloaded() As String()
         Return Directory.GetFiles(folder, "*_update.exe")
@@ -30,14 +44,11 @@ Public Class UpdateVersionTests
     Public Sub Version_menu_downloads_the_installer_over_an_old_copy_and_starts_it()
         File.Delete(mark)
         Update(New Uri(installer).AbsoluteUri)
+        WaitForRuns(1)
         File.WriteAllText(Downloaded().Single(), "old copy")
         Assert.False(Update(New Uri(installer).AbsoluteUri))
         Assert.Equal(File.ReadAllBytes(installer), File.ReadAllBytes(Downloaded().Single()))
-        For i As Integer = 1 To 100
-            If File.Exists(mark) AndAlso File.ReadAllLines(mark).Length = 2 Then Exit For
-            Thread.Sleep(100)
-        Next
-        Assert.Equal(2, File.ReadAllLines(mark).Length)
+        WaitForRuns(2)
     End Sub
 
     <Fact>
