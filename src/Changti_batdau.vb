@@ -44,7 +44,9 @@ Public Class Changti_batdau
             ' save.
             lbl_datetime.Text = ":" & s & " - " & Format(batdau, "dd/MM/yyyy")
         Catch ex As Exception
-
+            ' Without the stored start there is no baseline to shift from, so nothing can be saved.
+            MsgBox(ex.Message)
+            Me.Close()
         Finally
             sqlCnn.Close()
             sqlAdap.Dispose()
@@ -65,7 +67,7 @@ Public Class Changti_batdau
         Dim g2phut As Integer
         Dim n As Integer
         Try
-            ' Non-numeric input throws on conversion, and luudoi returns False.
+            ' Non-numeric input throws on conversion: the message is shown and luudoi returns False.
             g1gio = Format(lbl_gio.Text)
             g2gio = Format(tx_gio.Text)
             g1phut = Format(lbl_phut.Text)
@@ -100,6 +102,7 @@ Public Class Changti_batdau
                 Return False
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
             Return False
         Finally
             sqlCnn.Close()

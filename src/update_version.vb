@@ -9,6 +9,7 @@ Public Class update_version
                 Try
                     For Each proccess In System.Diagnostics.Process.GetProcessesByName("valmezo_update").ToArray()
                         proccess.Kill()
+                        proccess.WaitForExit()
                     Next
                 Catch
 
@@ -19,7 +20,7 @@ Public Class update_version
             Shell(adress & "\valmezo_update.exe")
             Application.Exit()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 

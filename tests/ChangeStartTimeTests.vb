@@ -66,10 +66,37 @@ Public Class ChangeStartTimeTests
             dialog.tx_gio.Text = hour
             dialog.tx_phut.Text = minute
         End If
-        Assert.False(dialog.luudoi())
+        Closed(Sub() Assert.False(dialog.luudoi()))
         Assert.True(dialog.Visible)
         Assert.Equal(start, StoredStart())
         Assert.Null(Sql("SELECT batdau FROM bill1 WHERE ms = @ms", 4))
         dialog.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Unreadable_start_is_told_and_closes_the_dialog_before_a_save()
+        Sql("UPDATE bill1 SET batdau = NULL")
+        Dim main As QL_ban_hang = MyProject.Forms.QL_ban_hang
+        main.Show()
+        main.TabControl1.SelectedTab = main.TabPage4
+        main.bt_ban_03.PerformClick()
+        Dim before As String = main.lbl_gio_batdau.Text
+        ' Were the dialog left open, the user would type a time and save it.
+        Dim typing As New Timer With {.Interval = 1000}
+        AddHandler typing.Tick, Sub()
+                                    typing.Stop()
+                                    Dim dialog As Changti_batdau = MyProject.Forms.Changti_batdau
+                                    dialog.tx_gio.Text = "19"
+                                    dialog.tx_phut.Text = "05"
+                                    dialog.bt_luu.PerformClick()
+                                    dialog.Close()
+                                End Sub
+        typing.Start()
+        Assert.Equal(1, Closed(Sub() main.bt_changtibd.PerformClick()))
+        typing.Stop()
+        Assert.False(MyProject.Forms.Changti_batdau.Visible)
+        Assert.Equal(DBNull.Value, Sql("SELECT batdau FROM bill1 WHERE ms = @ms", 3))
+        Assert.Equal(before, main.lbl_gio_batdau.Text)
+        main.Close()
     End Sub
 End Class

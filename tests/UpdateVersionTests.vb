@@ -15,7 +15,7 @@ Public Class UpdateVersionTests
                                  Dim main As QL_ban_hang = MyProject.Forms.QL_ban_hang
                                  MyProject.Forms.Form1.tx_loadsetup.Text = address
                                  AddHandler main.Shown, Sub()
-                                                            main.mm_infoversion.PerformClick()
+                                                            Closed(Sub() main.mm_infoversion.PerformClick())
                                                             open = MyProject.Forms.update_version.Visible
                                                             MyProject.Forms.update_version.Close()
                                                             main.Close()
