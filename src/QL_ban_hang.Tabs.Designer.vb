@@ -6,24 +6,30 @@ Partial Class QL_ban_hang
         Dim DataGridViewCellStyle48 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim DataGridViewCellStyle49 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim DataGridViewCellStyle50 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
-        lbl_ms_cus_nhanphong.Size = New System.Drawing.Size(29, 18)
-        lbl_ms_cus_nhanphong.TabIndex = 14
-        lbl_ms_cus_nhanphong.Text = "ms"
-        lbl_ms_cus_nhanphong.Visible = False
-        lbl_nl_name_nhom.AutoSize = True
-        lbl_nl_name_nhom.Location = New System.Drawing.Point(73, 41)
-        lbl_nl_name_nhom.Name = "lbl_nl_name_nhom"
-        lbl_nl_name_nhom.Size = New System.Drawing.Size(29, 18)
-        lbl_nl_name_nhom.TabIndex = 13
-        lbl_nl_name_nhom.Text = "ms"
-        lbl_nl_name_nhom.Visible = False
-        lbl_ms_nl_nhom.AutoSize = True
-        lbl_ms_nl_nhom.Location = New System.Drawing.Point(38, 41)
-        lbl_ms_nl_nhom.Name = "lbl_ms_nl_nhom"
-        lbl_ms_nl_nhom.Size = New System.Drawing.Size(29, 18)
-        lbl_ms_nl_nhom.TabIndex = 12
-        lbl_ms_nl_nhom.Text = "ms"
-        lbl_ms_nl_nhom.Visible = False
+        Me.lbl_ms_cus_nhanphong.Size = New System.Drawing.Size(29, 18)
+        Me.lbl_ms_cus_nhanphong.TabIndex = 14
+        Me.lbl_ms_cus_nhanphong.Text = "ms"
+        Me.lbl_ms_cus_nhanphong.Visible = False
+        '
+        'lbl_nl_name_nhom
+        '
+        Me.lbl_nl_name_nhom.AutoSize = True
+        Me.lbl_nl_name_nhom.Location = New System.Drawing.Point(73, 41)
+        Me.lbl_nl_name_nhom.Name = "lbl_nl_name_nhom"
+        Me.lbl_nl_name_nhom.Size = New System.Drawing.Size(29, 18)
+        Me.lbl_nl_name_nhom.TabIndex = 13
+        Me.lbl_nl_name_nhom.Text = "ms"
+        Me.lbl_nl_name_nhom.Visible = False
+        '
+        'lbl_ms_nl_nhom
+        '
+        Me.lbl_ms_nl_nhom.AutoSize = True
+        Me.lbl_ms_nl_nhom.Location = New System.Drawing.Point(38, 41)
+        Me.lbl_ms_nl_nhom.Name = "lbl_ms_nl_nhom"
+        Me.lbl_ms_nl_nhom.Size = New System.Drawing.Size(29, 18)
+        Me.lbl_ms_nl_nhom.TabIndex = 12
+        Me.lbl_ms_nl_nhom.Text = "ms"
+        Me.lbl_ms_nl_nhom.Visible = False
         '
         'gr_nl
         '
