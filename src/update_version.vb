@@ -4,10 +4,8 @@ Public Class update_version
         adress = My.Application.Info.DirectoryPath
         Try
             If FileIO.FileSystem.FileExists(adress & "\valmezo_update.exe") = True Then
-                Dim proccessList() As System.Diagnostics.Process
-                proccessList = System.Diagnostics.Process.GetProcesses()
                 Try
-                    For Each proccess In System.Diagnostics.Process.GetProcessesByName("valmezo_update").ToArray()
+                    For Each proccess In System.Diagnostics.Process.GetProcessesByName("valmezo_update")
                         proccess.Kill()
                         proccess.WaitForExit()
                     Next
