@@ -68,10 +68,10 @@ Public Class Changti_batdau
         Dim n As Integer
         Try
             ' Non-numeric input throws on conversion: the message is shown and luudoi returns False.
-            g1gio = Format(lbl_gio.Text)
-            g2gio = Format(tx_gio.Text)
-            g1phut = Format(lbl_phut.Text)
-            g2phut = Format(tx_phut.Text)
+            g1gio = lbl_gio.Text
+            g2gio = tx_gio.Text
+            g1phut = lbl_phut.Text
+            g2phut = tx_phut.Text
             sqlCnn = New SqlConnection(sqlconec)
             sqlCmd.Connection = sqlCnn
             sqlCnn.Open()
@@ -79,7 +79,6 @@ Public Class Changti_batdau
             If g2phut <> g1phut Or g2gio <> g1gio Then
                 g2gio = g2gio - g1gio
                 g2phut = g2phut - g1phut
-                sqlStr = "Update bill1 "
                 ' Shifts the stored start by the difference instead of setting it, so the date and
                 ' seconds stay. Shown 18:28 and typed 19:05 gives hours +1 and minutes -23, so the
                 ' result is 19:05.
