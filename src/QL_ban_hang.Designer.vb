@@ -969,10 +969,10 @@ Partial Class QL_ban_hang
         Me.lbl_ms_cus_nhanphong.AutoSize = True
         Me.lbl_ms_cus_nhanphong.Location = New System.Drawing.Point(107, 72)
         Me.lbl_ms_cus_nhanphong.Name = "lbl_ms_cus_nhanphong"
-        Me.InitializeComponentPart2()
-        Me.InitializeComponentPart3()
-        Me.InitializeComponentPart4()
-        Me.InitializeComponentPart5()
+        Me.InitializeComponentTabs()
+        Me.InitializeComponentRoomAndKhu01()
+        Me.InitializeComponentKhu02AndKhu03()
+        Me.InitializeComponentKhu03AndForm()
     End Sub
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents mm_ban_hang As System.Windows.Forms.ToolStripMenuItem

@@ -5,7 +5,7 @@ Partial Class QL_ban_hang
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeComponentKhu02AndKhu03()
         Me.TabPage6.Controls.Add(Me.bt_ban_21)
         Me.TabPage6.Controls.Add(Me.bt_ban_22)
         Me.TabPage6.Controls.Add(Me.bt_ban_23)

@@ -5,7 +5,7 @@ Partial Class QL_ban_hang
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeComponentRoomAndKhu01()
         Me.Label3.Location = New System.Drawing.Point(6, 103)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(57, 18)
